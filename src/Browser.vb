@@ -130,7 +130,7 @@ Public Class Browser
 
     Private Sub Webview_Downloads_Click(sender As Object, e As EventArgs) Handles Webview_Downloads.Click
         Try
-
+            Downloads.ShowDialog()
         Catch ex As Exception
 
         End Try
@@ -377,17 +377,17 @@ exit"
             Dim iniPath As String = ".\config\Extensions\Google.xmod"
 
             ' Write to Extension-Mod
-            WritePrivateProfileString("</mod>", "</CompanyName>", "Google LLC", iniPath)
+            INIDatei.WritePrivateProfileString("</mod>", "</CompanyName>", "Google LLC", iniPath)
 
-            WritePrivateProfileString("</mod>", "</String>", "00 00 01 00 G1 00 07 1C 6B 09", iniPath)
+            INIDatei.WritePrivateProfileString("</mod>", "</String>", "00 00 01 00 G1 00 07 1C 6B 09", iniPath)
 
             ' Pfad zur .ini-Datei
             Dim iniPath2 As String = ".\config\Extensions\xSafe.xmod"
 
             ' Write to Extension-Mod
-            WritePrivateProfileString("</mod>", "</CompanyName>", "Example Studio ©", iniPath2)
+            INIDatei.WritePrivateProfileString("</mod>", "</CompanyName>", "Example Studio ©", iniPath2)
 
-            WritePrivateProfileString("</mod>", "</String>", "00 00 01 00 E2 00 00 0F 0A X3", iniPath2)
+            INIDatei.WritePrivateProfileString("</mod>", "</String>", "00 00 01 00 E2 00 00 0F 0A X3", iniPath2)
         Catch ex As Exception
 
         End Try

@@ -176,7 +176,7 @@ Public Class Updater
             Server_Update_Start.Stop()
             Status.Text = "XBrowser - Update."
             Guna2Button2.Enabled = True
-            Form1.Opacity = 100.0
+            Browser.Opacity = 100.0
             My.Settings.Save()
             Me.Close()
 

@@ -117,14 +117,14 @@ Public Class Win32Updater
                     Dim currentVersion As Version = My.Application.Info.Version
 
                     If newVersion = currentVersion Then
-                        WritePrivateProfileString(My.Computer.Clock.LocalTime, "INFO", $"Process. [Update-Current]", ".\config\ErrorLogs.log")
+                        INIDatei.WritePrivateProfileString(My.Computer.Clock.LocalTime, "INFO", $"Process. [Update-Current]", ".\config\ErrorLogs.log")
                         Label_Status.Text = $"xBrowser ist bereits Aktuell. v{currentVersion}"
                         Button_Update.Text = "Beenden"
                         Preloader.Visible = False
                         Button_Update.Enabled = True
                         Button_Update.Visible = True
                     Else
-                        WritePrivateProfileString(My.Computer.Clock.LocalTime, "INFO", $"Process. [Update-Available]", ".\config\ErrorLogs.log")
+                        INIDatei.WritePrivateProfileString(My.Computer.Clock.LocalTime, "INFO", $"Process. [Update-Available]", ".\config\ErrorLogs.log")
                         Label_Status.Text = $"Update: v{newVersion} Verfügbar."
 
                         Button_Update.Text = "Herunterladen"
@@ -152,14 +152,14 @@ Public Class Win32Updater
                         End Try
                     End If
                 Else
-                    WritePrivateProfileString(My.Computer.Clock.LocalTime, "ERROR", $"Process. [Parsen-Update]", ".\config\ErrorLogs.log")
+                    INIDatei.WritePrivateProfileString(My.Computer.Clock.LocalTime, "ERROR", $"Process. [Parsen-Update]", ".\config\ErrorLogs.log")
                     MessageBox.Show("Fehler beim Parsen der Online-Version.")
                     Preloader.Visible = False
                     My.Settings.Save()
                     Me.Close()
                 End If
             Else
-                WritePrivateProfileString(My.Computer.Clock.LocalTime, "ERROR", $"Process. [DNS-Ping]", ".\config\ErrorLogs.log")
+                INIDatei.WritePrivateProfileString(My.Computer.Clock.LocalTime, "ERROR", $"Process. [DNS-Ping]", ".\config\ErrorLogs.log")
                 MessageBox.Show("Keine Verbindung zu raw.githubusercontent.com.")
                 Preloader.Visible = False
                 My.Settings.Save()
@@ -170,7 +170,7 @@ Public Class Win32Updater
             ' Error handling for download or version comparison
             MsgBox("Error: " & ex.Message)
 
-            WritePrivateProfileString(My.Computer.Clock.LocalTime, "ERROR", $"Process. [Update-Check]", ".\config\ErrorLogs.log")
+            INIDatei.WritePrivateProfileString(My.Computer.Clock.LocalTime, "ERROR", $"Process. [Update-Check]", ".\config\ErrorLogs.log")
 
 
             Label_Status.Text = $"Fehler beim Herunterladen oder Vergleichen der Versionen: {ex.Message}"

@@ -175,6 +175,7 @@ Public Class Win32Updater
 
             Label_Status.Text = $"Fehler beim Herunterladen oder Vergleichen der Versionen: {ex.Message}"
             Button_Update.Text = "Beenden"
+            Button_Update.Enabled = True
 
             Preloader.Visible = False
         End Try

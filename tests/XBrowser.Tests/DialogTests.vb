@@ -1,0 +1,104 @@
+Public Class DialogTests
+    <Fact>
+    Public Sub Einstellungen_KeepsBothOptionsOnAndOkCloses()
+        Ui.Run(Sub()
+                   Dim form = Ui.Browser()
+                   Dim options As Boolean() = Nothing
+                   Ui.Answers.Add(Function(f)
+                                      Dim settings = TryCast(f, XBrowser.Settings)
+                                      If settings Is Nothing Then Return False
+                                      settings.G2CB1.Checked = False
+                                      settings.G2CB2.Checked = False
+                                      options = {settings.G2CB1.Checked, settings.G2CB2.Checked}
+                                      settings.Button_OK.PerformClick()
+                                      Return True
+                                  End Function)
+                   form.Webview_Config.PerformClick()
+                   Assert.Equal({True, True}, options)
+                   Assert.False(XBrowser.My.MyProject.Forms.Settings.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Downloads_OpensAndOkCloses()
+        Ui.Run(Sub()
+                   Dim form = Ui.Browser()
+                   Dim opened As Boolean = False
+                   Ui.Answers.Add(Function(f)
+                                      Dim downloads = TryCast(f, XBrowser.Downloads)
+                                      If downloads Is Nothing Then Return False
+                                      opened = True
+                                      downloads.Guna2Button1.PerformClick()
+                                      Return True
+                                  End Function)
+                   form.Webview_Downloads.PerformClick()
+                   Assert.True(opened)
+                   Assert.False(XBrowser.My.MyProject.Forms.Downloads.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DevMenu_ShowsBoundsDpiAndHashCode()
+        Ui.Run(Sub()
+                   Dim form = Ui.Browser()
+                   form.ToolStripMenuItem2.PerformClick()
+                   form.WebView2DeviceDpiToolStripMenuItem.PerformClick()
+                   form.WebView2GetHashCodeToolStripMenuItem.PerformClick()
+                   Assert.Equal(3, Ui.Messages.Count)
+                   Assert.Contains(form.WebView2.Bounds.ToString(), Ui.Messages(0))
+                   Assert.Matches("^DEV-String: \s+\d+", Ui.Messages(1))
+                   Assert.Contains(form.WebView2.GetHashCode().ToString(), Ui.Messages(2))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Ueber_ShowsEngineAppCopyrightAndTitle()
+        Ui.Run(Sub()
+                   Dim form = Ui.Browser()
+                   Dim labels As String() = Nothing
+                   Ui.Answers.Add(Function(f)
+                                      Dim about = TryCast(f, XBrowser.About)
+                                      If about Is Nothing Then Return False
+                                      labels = {about.Browser_Engine.Text, about.Browser_Version.Text, about.Browser_OEM.Text, about.Browser_Name.Text}
+                                      about.Button_OK.PerformClick()
+                                      Return True
+                                  End Function)
+                   form.Webview_About.PerformClick()
+                   Dim program = Reflection.Assembly.GetEntryAssembly()
+                   Assert.Equal({"Engine: v" & form.WebView2.ProductVersion, "App: v" & program.GetName().Version.ToString(),
+                                 program.GetCustomAttributes(GetType(Reflection.AssemblyCopyrightAttribute), False).Cast(Of Reflection.AssemblyCopyrightAttribute).Single().Copyright,
+                                 program.GetCustomAttributes(GetType(Reflection.AssemblyTitleAttribute), False).Cast(Of Reflection.AssemblyTitleAttribute).Single().Title}, labels)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Beenden_ClosesTheProgram()
+        Ui.Run(Sub()
+                   Dim form = Ui.Browser()
+                   form.Webview_Exit.PerformClick()
+                   Ui.Pump()
+                   Assert.Empty(Application.OpenForms)
+                   Assert.True(form.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateSuchen_WithoutServer_ReportsLogsAndOffersBeenden()
+        Ui.Run(Sub()
+                   Dim form = Ui.Browser()
+                   Dim offered As String = Nothing
+                   Ui.Answers.Add(Function(f)
+                                      Dim updater = TryCast(f, XBrowser.Win32Updater)
+                                      If updater Is Nothing OrElse Not updater.Button_Update.Enabled Then Return False
+                                      If updater.Button_Update.Text = "Beenden" Then offered = updater.Label_Status.Text
+                                      updater.Button_Update.PerformClick()
+                                      Return True
+                                  End Function)
+                   form.Webview_Updater.PerformClick()
+                   Assert.StartsWith("Fehler beim Herunterladen oder Vergleichen der Versionen", offered)
+                   Assert.Contains(Ui.Messages, Function(m) m.StartsWith("Error: "))
+                   Assert.Contains("ERROR=Process. [Update-Check]", File.ReadAllLines(".\config\ErrorLogs.log"))
+                   Assert.True(form.Visible)
+               End Sub)
+    End Sub
+End Class

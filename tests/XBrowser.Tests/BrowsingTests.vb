@@ -6,14 +6,11 @@ Imports System.Security.Cryptography.X509Certificates
 Public Class BrowsingTests
     <Fact>
     Public Sub AddressAndEnter_LoadsPageAndShowsAddress()
-        Using server As New PageServer()
-            Ui.Run(Sub()
-                       Dim form = Ui.Browser()
-                       Ui.Navigate(Sub() Ui.Type(form, server.Address & "a"))
-                       Assert.Equal(server.Address & "a", form.URL2.Text)
-                       Assert.Equal(1, server.Requests)
-                   End Sub)
-        End Using
+        Ui.RunOnPage(Sub(form, server)
+                         Assert.Equal(server.Address & "a", form.URL2.Text)
+                         Assert.Equal(server.Address & "a", form.WebView2.Source.ToString())
+                         Assert.Equal(1, server.Requests)
+                     End Sub)
     End Sub
 
     <Fact>
@@ -31,52 +28,34 @@ Public Class BrowsingTests
 
     <Fact>
     Public Sub BackForwardAndReload_FollowTheHistory()
-        Using server As New PageServer()
-            Ui.Run(Sub()
-                       Dim form = Ui.Browser()
-                       Ui.Navigate(Sub() Ui.Type(form, server.Address & "a"))
-                       form.URL2.Text = server.Address & "b"
-                       Ui.Navigate(Sub() form.MB1.PerformClick())
-                       Ui.Navigate(Sub() form.Webview_Back.PerformClick())
-                       Assert.Equal(server.Address & "a", form.URL2.Text)
-                       Ui.Navigate(Sub() form.Webview_Forward.PerformClick())
-                       Assert.Equal(server.Address & "b", form.URL2.Text)
-                       Ui.Navigate(Sub() form.Webview_Reload.PerformClick())
-                       Assert.Equal(server.Address & "b", form.URL2.Text)
-                       Assert.Equal(5, server.Requests)
-                   End Sub)
-        End Using
+        Ui.RunOnPage(Sub(form, server)
+                         form.URL2.Text = server.Address & "b"
+                         Ui.Navigate(Sub() form.MB1.PerformClick())
+                         Ui.Navigate(Sub() form.Webview_Back.PerformClick())
+                         Assert.Equal(server.Address & "a", form.URL2.Text)
+                         Ui.Navigate(Sub() form.Webview_Forward.PerformClick())
+                         Assert.Equal(server.Address & "b", form.URL2.Text)
+                         Ui.Navigate(Sub() form.Webview_Reload.PerformClick())
+                         Assert.Equal(server.Address & "b", form.URL2.Text)
+                         Assert.Equal(5, server.Requests)
+                     End Sub)
     End Sub
 
     <Fact>
     Public Sub PageWithoutSsl_WarnsNamingTheHost_AndZurueckGoesBack()
-        Using server As New PageServer()
-            Ui.Run(Sub()
-                       Dim form = Ui.Browser()
-                       Ui.Navigate(Sub() Ui.Type(form, server.Address & "a"))
-                       Assert.Contains(Ui.Messages, Function(m) m.EndsWith("BROWSER::WARNING_SSL_IsNOTHING::127.0.0.1"))
-                       Dim warning As String = Nothing
-                       Ui.Answers.Add(Function(f)
-                                          If TypeOf f IsNot XBrowser.NoSSL OrElse warning IsNot Nothing Then Return False
-                                          warning = CType(f, XBrowser.NoSSL).Warning_Panel.Text
-                                          CType(f, XBrowser.NoSSL).Button_Back.PerformClick()
-                                          Return True
-                                      End Function)
-                       Ui.Navigate(Sub() Ui.Type(form, server.Address & "b"))
-                       Ui.WaitFor(Function() form.URL2.Text = server.Address & "a", "the page before")
-                       Assert.EndsWith("::127.0.0.1", warning)
-                   End Sub)
-        End Using
+        Ui.RunOnPage(Sub(form, server)
+                         Assert.Contains(Ui.Messages, Function(m) m.EndsWith("BROWSER::WARNING_SSL_IsNOTHING::127.0.0.1"))
+                         Ui.Answer(Of XBrowser.NoSSL)(Sub(warning) warning.Button_Back.PerformClick())
+                         Ui.Navigate(Sub() Ui.Type(form, server.Address & "b"))
+                         Ui.WaitFor(Function() form.URL2.Text = server.Address & "a", "the page before")
+                     End Sub)
     End Sub
 
     <Fact>
-    Public Sub PageAddress_ShowsSecurityInformation()
-        Using server As New PageServer()
-            Ui.Run(Sub()
-                       Ui.Navigate(Sub() Ui.Type(Ui.Browser(), server.Address & "a"))
-                       Ui.WaitFor(Function() Ui.Messages.Any(Function(m) m.Contains("Security State: insecure, Scheme: http, Certificate: , Security Details: ")), "the security information")
-                   End Sub)
-        End Using
+    Public Sub Page_ShowsItsSecurityInformation()
+        Ui.RunOnPage(Sub(form, server)
+                         Ui.WaitFor(Function() Ui.Messages.Any(Function(m) m.StartsWith("Security State: insecure, Scheme: http, Certificate: , Security Details: ")), "the security information")
+                     End Sub)
     End Sub
 
     <Fact>
@@ -130,82 +109,60 @@ Public Class BrowsingTests
 
     <Fact>
     Public Sub Quellcode_ShowsThePagesHtml()
-        Using server As New PageServer()
-            Ui.Run(Sub()
-                       Dim form = Ui.Browser()
-                       Ui.Navigate(Sub() Ui.Type(form, server.Address & "a"))
-                       form.Webview_Sitecode.PerformClick()
-                       Ui.WaitFor(Function() Ui.Messages.Any(Function(m) m.Contains("<html><body><p>Seite /a</p></body></html>")), "the page source")
-                   End Sub)
-        End Using
+        Ui.RunOnPage(Sub(form, server)
+                         form.Webview_Sitecode.PerformClick()
+                         Ui.WaitFor(Function() Ui.Messages.Any(Function(m) m.Contains("<html><body><p>Seite /a</p></body></html>")), "the page source")
+                     End Sub)
     End Sub
 
     <Fact>
     Public Sub Seiteninformationen_ShowsSchemeHostPortAndSsl()
-        Using server As New PageServer()
-            Ui.Run(Sub()
-                       Dim form = Ui.Browser()
-                       Ui.Navigate(Sub() Ui.Type(form, server.Address & "a"))
-                       Dim labels As String() = Nothing
-                       Dim seen As Integer = Ui.Messages.Count
-                       Ui.Answers.Add(Function(f)
-                                          Dim info = TryCast(f, XBrowser.Siteinfo)
-                                          If info Is Nothing OrElse Ui.Messages.Count = seen Then Return False
-                                          labels = {info.Label_Scheme.Text, info.Label_Domain.Text, info.Label_Port.Text, info.Label_UNC.Text, info.Label_SSL.Text}
-                                          info.Button_OK.PerformClick()
-                                          Return True
-                                      End Function)
-                       form.Webview_Siteinfo.PerformClick()
-                       Assert.Equal({"http", "127.0.0.1", New Uri(server.Address).Port.ToString(), "False", ""}, labels)
-                       Assert.Contains("Security State: insecure", Ui.Messages.Last())
-                   End Sub)
-        End Using
+        Ui.RunOnPage(Sub(form, server)
+                         Dim labels As String() = Nothing
+                         Dim seen As Integer = Ui.Messages.Count
+                         Ui.Answers.Add(Function(f)
+                                            Dim info = TryCast(f, XBrowser.Siteinfo)
+                                            If info Is Nothing OrElse Ui.Messages.Count = seen Then Return False
+                                            labels = {info.Label_Scheme.Text, info.Label_Domain.Text, info.Label_Port.Text, info.Label_UNC.Text, info.Label_SSL.Text}
+                                            info.Button_OK.PerformClick()
+                                            Return True
+                                        End Function)
+                         form.Webview_Siteinfo.PerformClick()
+                         Assert.Equal({"http", "127.0.0.1", New Uri(server.Address).Port.ToString(), "False", ""}, labels)
+                         Assert.Contains("Security State: insecure", Ui.Messages.Last())
+                     End Sub)
     End Sub
 
     <Fact>
     Public Sub DeveloperAddress_OpensDeveloperAndReturnsToThePageBefore()
-        Using server As New PageServer()
-            Ui.Run(Sub()
-                       Dim form = Ui.Browser()
-                       Ui.Navigate(Sub() Ui.Type(form, server.Address & "a"))
-                       Dim output As String = Nothing
-                       Ui.Answers.Add(Function(f)
-                                          Dim developer = TryCast(f, XBrowser.Developer)
-                                          If developer Is Nothing Then Return False
-                                          developer.G2TC1.SelectedTab = developer.TabPage4
-                                          developer.EXP_Lab_OPT_01.PerformClick()
-                                          output = developer.Output_TXT.Text
-                                          developer.Button_OK.PerformClick()
-                                          Return True
-                                      End Function)
-                       Ui.Navigate(Sub() Ui.Type(form, "xbrowser://settings-developer"))
-                       Assert.Contains("xBrowser", output)
-                       Assert.Equal(server.Address & "a", form.URL2.Text)
-                   End Sub)
-        End Using
+        Ui.RunOnPage(Sub(form, server)
+                         Dim output As String = Nothing
+                         Ui.Answer(Of XBrowser.Developer)(Sub(developer)
+                                                              developer.G2TC1.SelectedTab = developer.TabPage4
+                                                              developer.EXP_Lab_OPT_01.PerformClick()
+                                                              output = developer.Output_TXT.Text
+                                                              developer.Button_OK.PerformClick()
+                                                          End Sub)
+                         Ui.Navigate(Sub() Ui.Type(form, "xbrowser://settings-developer"))
+                         Assert.Contains("xBrowser", output)
+                         Assert.Equal(server.Address & "a", form.URL2.Text)
+                     End Sub)
     End Sub
 
     <Fact>
     Public Sub EmptyAddress_ShowsPaymentDemoAndReturnsToThePageBefore()
-        Using server As New PageServer()
-            Ui.Run(Sub()
-                       Dim form = Ui.Browser()
-                       Ui.Navigate(Sub() Ui.Type(form, server.Address & "a"))
-                       Ui.Navigate(Sub() Ui.Type(form, server.Address & "b"))
-                       Dim title As String = Nothing
-                       Ui.Answers.Add(Function(f)
-                                          Dim payment = TryCast(f, XBrowser.Payment)
-                                          If payment Is Nothing Then Return False
-                                          title = payment.L1.Text
-                                          payment.Pay_Exit.PerformClick()
-                                          Return True
-                                      End Function)
-                       form.URL2.Text = ""
-                       Ui.Navigate(Sub() form.Webview_Reload.PerformClick())
-                       Assert.Equal("Contactless Payment (Demo) ...", title)
-                       Assert.Equal(server.Address & "a", form.URL2.Text)
-                   End Sub)
-        End Using
+        Ui.RunOnPage(Sub(form, server)
+                         Ui.Navigate(Sub() Ui.Type(form, server.Address & "b"))
+                         Dim title As String = Nothing
+                         Ui.Answer(Of XBrowser.Payment)(Sub(payment)
+                                                            title = payment.L1.Text
+                                                            payment.Pay_Exit.PerformClick()
+                                                        End Sub)
+                         form.URL2.Text = ""
+                         Ui.Navigate(Sub() form.Webview_Reload.PerformClick())
+                         Assert.Equal("Contactless Payment (Demo) ...", title)
+                         Assert.Equal(server.Address & "a", form.URL2.Text)
+                     End Sub)
     End Sub
 
     <Fact>

@@ -4,15 +4,12 @@ Public Class DialogTests
         Ui.Run(Sub()
                    Dim form = Ui.Browser()
                    Dim options As Boolean() = Nothing
-                   Ui.Answers.Add(Function(f)
-                                      Dim settings = TryCast(f, XBrowser.Settings)
-                                      If settings Is Nothing Then Return False
-                                      settings.G2CB1.Checked = False
-                                      settings.G2CB2.Checked = False
-                                      options = {settings.G2CB1.Checked, settings.G2CB2.Checked}
-                                      settings.Button_OK.PerformClick()
-                                      Return True
-                                  End Function)
+                   Ui.Answer(Of XBrowser.Settings)(Sub(settings)
+                                                       settings.G2CB1.Checked = False
+                                                       settings.G2CB2.Checked = False
+                                                       options = {settings.G2CB1.Checked, settings.G2CB2.Checked}
+                                                       settings.Button_OK.PerformClick()
+                                                   End Sub)
                    form.Webview_Config.PerformClick()
                    Assert.Equal({True, True}, options)
                    Assert.False(XBrowser.My.MyProject.Forms.Settings.Visible)
@@ -24,13 +21,10 @@ Public Class DialogTests
         Ui.Run(Sub()
                    Dim form = Ui.Browser()
                    Dim opened As Boolean = False
-                   Ui.Answers.Add(Function(f)
-                                      Dim downloads = TryCast(f, XBrowser.Downloads)
-                                      If downloads Is Nothing Then Return False
-                                      opened = True
-                                      downloads.Guna2Button1.PerformClick()
-                                      Return True
-                                  End Function)
+                   Ui.Answer(Of XBrowser.Downloads)(Sub(downloads)
+                                                        opened = True
+                                                        downloads.Guna2Button1.PerformClick()
+                                                    End Sub)
                    form.Webview_Downloads.PerformClick()
                    Assert.True(opened)
                    Assert.False(XBrowser.My.MyProject.Forms.Downloads.Visible)
@@ -56,13 +50,10 @@ Public Class DialogTests
         Ui.Run(Sub()
                    Dim form = Ui.Browser()
                    Dim labels As String() = Nothing
-                   Ui.Answers.Add(Function(f)
-                                      Dim about = TryCast(f, XBrowser.About)
-                                      If about Is Nothing Then Return False
-                                      labels = {about.Browser_Engine.Text, about.Browser_Version.Text, about.Browser_OEM.Text, about.Browser_Name.Text}
-                                      about.Button_OK.PerformClick()
-                                      Return True
-                                  End Function)
+                   Ui.Answer(Of XBrowser.About)(Sub(about)
+                                                    labels = {about.Browser_Engine.Text, about.Browser_Version.Text, about.Browser_OEM.Text, about.Browser_Name.Text}
+                                                    about.Button_OK.PerformClick()
+                                                End Sub)
                    form.Webview_About.PerformClick()
                    Dim program = Reflection.Assembly.GetEntryAssembly()
                    Assert.Equal({"Engine: v" & form.WebView2.ProductVersion, "App: v" & program.GetName().Version.ToString(),

@@ -53,6 +53,28 @@ Friend Module Ui
         failure?.Throw()
     End Sub
 
+    ''' <summary>Runs the test with the main form showing page "/a" of a page server of its own.</summary>
+    Public Sub RunOnPage(test As Action(Of XBrowser.Browser, PageServer))
+        Using server As New PageServer()
+            Run(Sub()
+                    Dim form = Browser()
+                    Navigate(Sub() Type(form, server.Address & "a"))
+                    test(form, server)
+                End Sub)
+        End Using
+    End Sub
+
+    ''' <summary>Answers the next dialog of type T with the action.</summary>
+    Public Sub Answer(Of T As Form)(action As Action(Of T))
+        Dim done As Boolean = False
+        Answers.Add(Function(f)
+                        If done OrElse TypeOf f IsNot T Then Return False
+                        done = True
+                        action(CType(CObj(f), T))
+                        Return True
+                    End Function)
+    End Sub
+
     ''' <summary>The main form as the program makes it (My.Forms.Browser), shown, its start page tried.</summary>
     Public Function Browser() As XBrowser.Browser
         Dim form As XBrowser.Browser = Global.XBrowser.My.MyProject.Forms.Browser

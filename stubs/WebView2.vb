@@ -148,6 +148,8 @@ Namespace Microsoft.Web.WebView2.WinForms
                 Using response As WebResponse = request.GetResponse(), reader As New StreamReader(response.GetResponseStream())
                     loaded.Html = reader.ReadToEnd()
                 End Using
+                Dim text As String = Regex.Replace(loaded.Html, "<(script|style)[\s\S]*?</\1>|<[^>]*>", " ", RegexOptions.IgnoreCase)
+                loaded.Text = Regex.Replace(WebUtility.HtmlDecode(text), "\s*\n\s*|[ \t]{2,}", Function(m) If(m.Value.Contains(vbLf), vbCrLf, " ")).Trim()
                 loaded.Success = True
             Catch ex As Exception
                 Console.WriteLine("WebView2: " & target.ToString() & ": " & ex.Message)
@@ -176,10 +178,8 @@ Namespace Microsoft.Web.WebView2.WinForms
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            Dim text As String = Regex.Replace(If(Page.Html, ""), "<(script|style)[\s\S]*?</\1>|<[^>]*>", " ", RegexOptions.IgnoreCase)
-            text = Regex.Replace(WebUtility.HtmlDecode(text), "\s*\n\s*|[ \t]{2,}", Function(m) If(m.Value.Contains(vbLf), vbCrLf, " ")).Trim()
             Using pageFont As New Font(Font.FontFamily, CSng(Font.Size * ZoomFactor))
-                TextRenderer.DrawText(e.Graphics, If(shownSource?.ToString(), "") & vbCrLf & vbCrLf & text, pageFont,
+                TextRenderer.DrawText(e.Graphics, If(shownSource?.ToString(), "") & vbCrLf & vbCrLf & Page.Text, pageFont,
                                       ClientRectangle, If(BackColor.GetBrightness() < 0.5, Color.White, Color.Black), TextFormatFlags.WordBreak)
             End Using
         End Sub
@@ -191,10 +191,11 @@ Namespace Microsoft.Web.WebView2.WinForms
         End Sub
     End Class
 
-    ''' <summary>What a navigation brought: the document and, for https, the server's certificate.</summary>
+    ''' <summary>What a navigation brought: the document, its text and, for https, the server's certificate.</summary>
     Friend Class LoadedPage
         Public Address As Uri
         Public Html As String = ""
+        Public Text As String = ""
         Public Success As Boolean
         Public Certificate As X509Certificate2
         Public Errors As SslPolicyErrors

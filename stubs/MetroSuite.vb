@@ -38,30 +38,11 @@ Namespace MetroSuite
         Public Property RoundingArc As Integer
         Public Property Style As Design.Style
 
-        Private hovered, pressed As Boolean
-
-        Protected Overrides Sub OnMouseEnter(e As EventArgs)
-            hovered = True
-            MyBase.OnMouseEnter(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseLeave(e As EventArgs)
-            hovered = False
-            MyBase.OnMouseLeave(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
-            pressed = True
-            MyBase.OnMouseDown(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
-            pressed = False
-            MyBase.OnMouseUp(e)
-        End Sub
-
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             OnPaintBackground(e)
+            ' The button repaints when the mouse enters, leaves, presses or lets go.
+            Dim hovered As Boolean = ClientRectangle.Contains(PointToClient(MousePosition))
+            Dim pressed As Boolean = hovered AndAlso MouseButtons = Windows.Forms.MouseButtons.Left
             Dim fill As Color = If(Not Enabled, DisabledColor, If(pressed, PressedColor, If(hovered, HoverColor, DefaultColor)))
             Painting.Button(e.Graphics, ClientRectangle, fill, If(IsRound, RoundingArc \ 2, 0), Image, Size.Empty, Text, Font, ForeColor)
         End Sub

@@ -139,6 +139,8 @@ Public Class Browser
     Private Sub Webview_Updater_Click(sender As Object, e As EventArgs) Handles Webview_Updater.Click
         Try
             Win32Updater.ShowDialog()
+            ' Mono: Application.Exit inside the dialog leaves Application.Run waiting, so end it here
+            If Me.IsDisposed Then My.Application.ApplicationContext.MainForm = Nothing : Application.Exit()
         Catch ex As Exception
 
         End Try

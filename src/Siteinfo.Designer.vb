@@ -359,6 +359,7 @@ Partial Class Siteinfo
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.Name = "Siteinfo"
+        Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.State = CType(0, MetroSuite.MetroForm.FormState)
         Me.Style = CType(1, MetroSuite.Design.Style)

@@ -38,7 +38,7 @@ Public Class Win32Updater
 
                 Dim fileName As String = info.FileName
 
-                Dim DestinationPath = IO.Path.Combine(Application.StartupPath & "\Update", fileName)
+                Dim DestinationPath = IO.Path.Combine(Application.StartupPath & "/Update", fileName)
 
                 Try
                     WebClient.DownloadFile(downloadUrl, DestinationPath)

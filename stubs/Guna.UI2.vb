@@ -148,15 +148,24 @@ Namespace Guna.UI2.WinForms
         Public ReadOnly Property TabButtonIdleState As New ControlState
         Public ReadOnly Property TabButtonSelectedState As New ControlState
 
+        ''' <summary>Width and height of a tab button as it stands; on a Left or Right strip, Windows Forms takes the
+        ''' item size along the strip, so it is given turned round there, and the names are drawn across.</summary>
         Public Property TabButtonSize As Size
             Get
-                Return ItemSize
+                Return If(Alignment >= TabAlignment.Left, New Size(ItemSize.Height, ItemSize.Width), ItemSize)
             End Get
             Set(value As Size)
                 SizeMode = TabSizeMode.Fixed
-                ItemSize = value
+                ItemSize = If(Alignment >= TabAlignment.Left, New Size(value.Height, value.Width), value)
+                DrawMode = TabDrawMode.OwnerDrawFixed
             End Set
         End Property
+
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            Dim state As ControlState = If(e.Index = SelectedIndex, TabButtonSelectedState, TabButtonIdleState)
+            Painting.Button(e.Graphics, e.Bounds, state.FillColor, 0, Nothing, Size.Empty, TabPages(e.Index).Text,
+                            If(state.Font, Font), state.ForeColor)
+        End Sub
     End Class
 
     Public Class Guna2CheckBox

@@ -15,21 +15,41 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Start_WithPendingUpdate_WritesScriptAndReportsThatCmdIsMissing()
+    Public Sub Start_WithPendingUpdate_HandsOverToCmdAndStopsThere()
         Ui.Run(Sub()
                    Dim update As String = Path.Combine(Application.StartupPath & "/Update", "update.exe")
+                   Dim script As String = Path.Combine(Application.StartupPath, "update_script.bat")
                    Directory.CreateDirectory(Path.GetDirectoryName(update))
                    File.WriteAllText(update, "")
+                   Dim started As Date = Date.Now.AddSeconds(-1)
+                   Dim cmd As Diagnostics.Process = Nothing
                    Try
                        Using form As New XBrowser.Browser()
                            form.Show()
-                           Ui.WaitFor(Function() Ui.Messages.Any(Function(m) m.Contains("Fehler beim Aktualisieren")), "the update error")
+                           ' The script waits for this runner, named like Application.ExecutablePath, to end.
+                           Ui.WaitFor(Function()
+                                          cmd = Diagnostics.Process.GetProcesses().FirstOrDefault(Function(p) CommandLine(p, started).Contains("cmd.exe" & ChrW(0) & "/c" & ChrW(0) & script))
+                                          Return cmd IsNot Nothing
+                                      End Function, "cmd.exe on the update script")
+                           Ui.Pump()
+                           Assert.Empty(Ui.Messages)
+                           Assert.Null(form.WebView2.Source)
                        End Using
-                       Assert.Contains("update.exe", File.ReadAllText(Path.Combine(Application.StartupPath, "update_script.bat")))
+                       Assert.True(File.Exists(update))
                    Finally
+                       cmd?.Kill()
                        File.Delete(update)
-                       File.Delete(Path.Combine(Application.StartupPath, "update_script.bat"))
+                       File.Delete(script)
                    End Try
                End Sub)
     End Sub
+
+    ''' <summary>The command line of a process started since the given time, else "".</summary>
+    Private Function CommandLine(p As Diagnostics.Process, since As Date) As String
+        Try
+            Return If(p.StartTime >= since, File.ReadAllText($"/proc/{p.Id}/cmdline"), "")
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
 End Class

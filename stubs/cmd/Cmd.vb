@@ -49,7 +49,8 @@ Friend Module Cmd
         If line = "" OrElse line = ")" OrElse line.StartsWith(":") OrElse line.Equals("@echo off", StringComparison.OrdinalIgnoreCase) Then
         ElseIf Matches(line, "^tasklist \| find /i ""(.*)""$", command) Then
             ' As find's exit code: 0 when a running process other than this one is named so, else 1.
-            errorLevel = If(Process.GetProcesses().Any(Function(p) p.Id <> Process.GetCurrentProcess().Id AndAlso
+            Dim own As Integer = Process.GetCurrentProcess().Id
+            errorLevel = If(Process.GetProcesses().Any(Function(p) p.Id <> own AndAlso
                                                           ListedName(p).IndexOf(command.Groups(1).Value, StringComparison.OrdinalIgnoreCase) >= 0), 0, 1)
         ElseIf Matches(line, "^timeout /t (\d+)$", command) Then
             Threading.Thread.Sleep(CInt(command.Groups(1).Value) * 1000)

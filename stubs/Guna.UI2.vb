@@ -69,6 +69,16 @@ Namespace Guna.UI2.WinForms
                 TextAlign = value
             End Set
         End Property
+
+        ' Mono's Label leaves out a line that is a pixel taller than the label; this one shows it.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim flags As TextFormatFlags = TextFormatFlags.WordBreak
+            If (TextAlign And (ContentAlignment.TopCenter Or ContentAlignment.MiddleCenter Or ContentAlignment.BottomCenter)) <> 0 Then flags = flags Or TextFormatFlags.HorizontalCenter
+            If (TextAlign And (ContentAlignment.TopRight Or ContentAlignment.MiddleRight Or ContentAlignment.BottomRight)) <> 0 Then flags = flags Or TextFormatFlags.Right
+            If (TextAlign And (ContentAlignment.MiddleLeft Or ContentAlignment.MiddleCenter Or ContentAlignment.MiddleRight)) <> 0 Then flags = flags Or TextFormatFlags.VerticalCenter
+            If (TextAlign And (ContentAlignment.BottomLeft Or ContentAlignment.BottomCenter Or ContentAlignment.BottomRight)) <> 0 Then flags = flags Or TextFormatFlags.Bottom
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, flags)
+        End Sub
     End Class
 
     Public Class Guna2TextBox

@@ -39,8 +39,8 @@ Public Class About
 
     Public Function getSHA1Hash(strToHash As String) As String
         Dim sha1Obj As New System.Security.Cryptography.SHA1CryptoServiceProvider
-        ' ASCII encoding turns each non-ASCII character into "?".
-        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        ' UTF-8 keeps every character, so the hash is the standard SHA-1 of the text.
+        Dim bytesToHash() As Byte = System.Text.Encoding.UTF8.GetBytes(strToHash)
 
         bytesToHash = sha1Obj.ComputeHash(bytesToHash)
 

@@ -27,11 +27,17 @@ Public Module AcrylicForm
 
         Dim data As New WindowCompositionAttributeData()
         data.Attribute = WCA.ACCENT_POLICY
-        data.Data = Marshal.UnsafeAddrOfPinnedArrayElement(New AccentPolicy() {policy}, 0)
+        ' The policy stays pinned until the native call has returned, so it can't move meanwhile.
+        Dim pinned As GCHandle = GCHandle.Alloc(New AccentPolicy() {policy}, GCHandleType.Pinned)
+        data.Data = pinned.AddrOfPinnedObject()
         ' Four 4-byte fields, so the length passed is 16 bytes.
         data.DataLength = Marshal.SizeOf(Of AccentPolicy)()
 
-        SetWindowCompositionAttribute(windowHandle, data)
+        Try
+            SetWindowCompositionAttribute(windowHandle, data)
+        Finally
+            pinned.Free()
+        End Try
     End Sub
 
 

@@ -11,6 +11,7 @@ Public Class Browser
     Public Property API_Email As Object
 
     Dim securityManager As SecurityInformationManager
+    Dim sslInfo As CoreWebView2DevToolsProtocolEventReceiver
 
     Private Sub SSLInfo_EventReceived(sender As Object, e As CoreWebView2DevToolsProtocolEventReceivedEventArgs)
         Try
@@ -18,12 +19,13 @@ Public Class Browser
             Dim json As String = e.ParameterObjectAsJson
 
             ' Parse the JSON data and extract relevant security information
-            Dim securityState As String = JObject.Parse(json).SelectToken("params.securityState").ToString()
+            ' The JSON is the event's parameter object itself, so the fields are read at its top.
+            Dim securityState As String = JObject.Parse(json).SelectToken("securityState").ToString()
             ' SelectToken returns Nothing for a missing path, so ToString throws and the Catch
             ' shows the SSL-Info error instead.
-            Dim scheme As String = JObject.Parse(json).SelectToken("params.scheme").ToString()
-            Dim certificate As String = JObject.Parse(json).SelectToken("params.certificate").ToString()
-            Dim securityDetails As String = JObject.Parse(json).SelectToken("params.securityDetails").ToString()
+            Dim scheme As String = JObject.Parse(json).SelectToken("scheme").ToString()
+            Dim certificate As String = JObject.Parse(json).SelectToken("certificate").ToString()
+            Dim securityDetails As String = JObject.Parse(json).SelectToken("securityDetails").ToString()
 
             ' Show the extracted information
             MessageBox.Show($"Security State: {securityState}, Scheme: {scheme}, Certificate: {certificate}, Security Details: {securityDetails}")
@@ -66,10 +68,12 @@ Public Class Browser
 
         Try
             ' CoreWebView2 is Nothing until InitializeAsync has finished, so navigations before
-            ' that get no security-state handler.
-            If WebView2.CoreWebView2 IsNot Nothing Then
-                Dim sslInfo As CoreWebView2DevToolsProtocolEventReceiver = WebView2.CoreWebView2.GetDevToolsProtocolEventReceiver("SecurityStateChanged")
+            ' that get no security-state handler. The handler is added once; the Security domain
+            ' then reports every later change of the page's security state.
+            If WebView2.CoreWebView2 IsNot Nothing AndAlso sslInfo Is Nothing Then
+                sslInfo = WebView2.CoreWebView2.GetDevToolsProtocolEventReceiver("Security.securityStateChanged")
                 AddHandler sslInfo.DevToolsProtocolEventReceived, AddressOf SSLInfo_EventReceived
+                WebView2.CoreWebView2.CallDevToolsProtocolMethodAsync("Security.enable", "{}")
             End If
         Catch ex As Exception
             MsgBox("Error: 0x0000" & vbNewLine & vbNewLine & "CoreWebView2", MsgBoxStyle.Critical, "Error")
@@ -457,8 +461,8 @@ exit"
             ' Asynchrones Abrufen des Quellcodes der Seite
             Dim pageSourceJson As String = Await WebView2.ExecuteScriptAsync("document.documentElement.outerHTML;")
 
-            ' Entfernen der zusätzlichen Anführungszeichen um den Quellcode
-            pageSourceJson = pageSourceJson.Trim(""""c)
+            ' Das Ergebnis ist ein JSON-String: Anführungszeichen und Escapes werden dekodiert
+            pageSourceJson = Newtonsoft.Json.JsonConvert.DeserializeObject(Of String)(pageSourceJson)
 
             MsgBox(pageSourceJson, vbInformation, "Quellcode")
 

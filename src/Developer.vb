@@ -14,11 +14,12 @@ Public Class Developer
 #Region "Button OK."
     Private Sub Button_OK_Click(sender As Object, e As EventArgs) Handles Button_OK.Click
         Try
-            ' Save comes before Close; if it throws, the empty Catch skips Close and the dialog
-            ' stays open.
+            ' Save comes before Close; if it throws, Close is skipped and the dialog stays open
+            ' with the reason.
             My.Settings.Save()
             Me.Close()
         Catch ex As Exception
+            MsgBox("Fehler beim Speichern der Einstellungen: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 #End Region

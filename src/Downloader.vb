@@ -48,7 +48,7 @@ Public Class Downloader
                     ' A failed file is skipped, and the loop goes on with the next entry.
                     WebClient.DownloadFile(url, filePath)
                 Catch ex As Exception
-
+                    Console.WriteLine("Fehler beim Herunterladen der Datei " & fileName & ": " & ex.Message)
                 End Try
             Next
         End Using
@@ -68,8 +68,9 @@ Public Class Downloader
         For Each info In downloadInfoList
             Dim fileUrl As String = info(0)
             Dim filePath As String = info(1)
-            Dim webClient As New WebClient()
-            Await webClient.DownloadFileTaskAsync(fileUrl, filePath)
+            Using webClient As New WebClient()
+                Await webClient.DownloadFileTaskAsync(fileUrl, filePath)
+            End Using
         Next
     End Function
 

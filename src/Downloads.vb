@@ -38,9 +38,8 @@ Public Class Downloads
 
     Public Function getSHA1Hash(ByVal strToHash As String) As String
         Dim sha1Obj As New System.Security.Cryptography.SHA1CryptoServiceProvider
-        ' ASCII turns every non-ASCII character into "?", so such strings can produce the same
-        ' hash.
-        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        ' UTF-8 keeps every character, so the hash is the standard SHA-1 of the text.
+        Dim bytesToHash() As Byte = System.Text.Encoding.UTF8.GetBytes(strToHash)
         bytesToHash = sha1Obj.ComputeHash(bytesToHash)
         Dim strResult As String = ""
         For Each b As Byte In bytesToHash

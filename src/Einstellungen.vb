@@ -28,8 +28,8 @@ Public Class Einstellungen
     End Function
     Function getSHA1Hash(ByVal strToHash As String) As String
         Dim sha1Obj As New System.Security.Cryptography.SHA1CryptoServiceProvider
-        ' ASCII encoding turns non-ASCII characters into "?" before hashing.
-        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        ' UTF-8 keeps every character, so the hash is the standard SHA-1 of the text.
+        Dim bytesToHash() As Byte = System.Text.Encoding.UTF8.GetBytes(strToHash)
         bytesToHash = sha1Obj.ComputeHash(bytesToHash)
         Dim strResult As String = ""
         For Each b As Byte In bytesToHash
@@ -134,11 +134,11 @@ Public Class Einstellungen
             Dim Agendini As String = ".\app.cache\ConfigData.ini"
             INIDatei.WritePrivateProfileString(Agend, Agendkey, Agendvalue, Agendini)
             My.Settings.Save()
-            ' The dialog closes only after all four writes. An exception keeps it open without a
-            ' message, and some keys may already be written.
+            ' The dialog closes only after all four writes. An exception keeps it open with the
+            ' reason, and some keys may already be written.
             Me.Close()
         Catch ex As Exception
-
+            MsgBox("Fehler beim Speichern der Einstellungen: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub

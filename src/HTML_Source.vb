@@ -37,9 +37,8 @@ Public Class HTML_Source
     End Function
     Public Function getSHA1Hash(ByVal strToHash As String) As String
         Dim sha1Obj As New System.Security.Cryptography.SHA1CryptoServiceProvider
-        ' ASCII turns non-ASCII characters into '?', so such strings hash differently than under
-        ' UTF-8.
-        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        ' UTF-8 keeps every character, so the hash is the standard SHA-1 of the text.
+        Dim bytesToHash() As Byte = System.Text.Encoding.UTF8.GetBytes(strToHash)
 
         bytesToHash = sha1Obj.ComputeHash(bytesToHash)
 

@@ -25,13 +25,14 @@ Public Class Settings
     End Sub
 
     ''' <summary>
-    ''' If Save throws, Close is skipped and the dialog stays open.
+    ''' If Save throws, Close is skipped and the dialog stays open with the reason.
     ''' </summary>
     Private Sub Button_OK_Click(sender As Object, e As EventArgs) Handles Button_OK.Click
         Try
             My.Settings.Save()
             Me.Close()
         Catch ex As Exception
+            MsgBox("Fehler beim Speichern der Einstellungen: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 

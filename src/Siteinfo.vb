@@ -1,15 +1,17 @@
 Imports Microsoft.Web.WebView2.Core
 Imports Newtonsoft.Json.Linq
 Public Class Siteinfo
+    Private receiver As CoreWebView2DevToolsProtocolEventReceiver
+
     Private Sub SSLInfo_EventReceived(sender As Object, e As CoreWebView2DevToolsProtocolEventReceivedEventArgs)
         Dim json As String = e.ParameterObjectAsJson
 
         ' SelectToken returns Nothing for a missing path, so if any of these four fields is
         ' absent, ToString throws and nothing is shown.
-        Dim secState As String = JObject.Parse(json).SelectToken("params.securityState").ToString
-        Dim scheme As String = JObject.Parse(json).SelectToken("params.scheme").ToString
-        Dim cert As String = JObject.Parse(json).SelectToken("params.certificate").ToString
-        Dim details As String = JObject.Parse(json).SelectToken("params.securityDetails").ToString
+        Dim secState As String = JObject.Parse(json).SelectToken("securityState").ToString
+        Dim scheme As String = JObject.Parse(json).SelectToken("scheme").ToString
+        Dim cert As String = JObject.Parse(json).SelectToken("certificate").ToString
+        Dim details As String = JObject.Parse(json).SelectToken("securityDetails").ToString
         Label_SSL.Text = cert
         MessageBox.Show($"Security State: {secState}, Scheme: {scheme}, Certificate: {cert}, Security Details: {details}")
     End Sub
@@ -40,10 +42,12 @@ Public Class Siteinfo
             ' CoreWebView2 is Nothing until the control has initialised; then no listener is
             ' added.
             If Browser.WebView2.CoreWebView2 IsNot Nothing Then
-                ' Register to receive the SecurityStateChanged CDP event.
-                Dim receiver As CoreWebView2DevToolsProtocolEventReceiver =
-                Browser.WebView2.CoreWebView2.GetDevToolsProtocolEventReceiver("SecurityStateChanged")
+                ' Register to receive the Security.securityStateChanged CDP event, with the Security
+                ' domain enabled.
+                receiver =
+                Browser.WebView2.CoreWebView2.GetDevToolsProtocolEventReceiver("Security.securityStateChanged")
                 AddHandler receiver.DevToolsProtocolEventReceived, AddressOf SSLInfo_EventReceived
+                Browser.WebView2.CoreWebView2.CallDevToolsProtocolMethodAsync("Security.enable", "{}")
             End If
         Catch ex As Exception
 
@@ -58,6 +62,11 @@ Public Class Siteinfo
         Catch ex As Exception
             Exit Try
         End Try
+    End Sub
+
+    Private Sub Siteinfo_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' The handler added in Load goes with the form, so a closed form shows no more events.
+        If receiver IsNot Nothing Then RemoveHandler receiver.DevToolsProtocolEventReceived, AddressOf SSLInfo_EventReceived
     End Sub
 
     Private Sub Guna2HtmlLabel1_Click(sender As Object, e As EventArgs) Handles Label_Domain.Click

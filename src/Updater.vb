@@ -29,7 +29,7 @@ Public Class Updater
     End Function
     Function getSHA1Hash(ByVal strToHash As String) As String
         Dim sha1Obj As New SHA1CryptoServiceProvider
-        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        Dim bytesToHash() As Byte = System.Text.Encoding.UTF8.GetBytes(strToHash)
         bytesToHash = sha1Obj.ComputeHash(bytesToHash)
         Dim strResult As String = ""
         For Each b As Byte In bytesToHash
@@ -87,6 +87,7 @@ Public Class Updater
             My.Computer.Network.Ping("github.com")
             Server_Update_Check.Start()
         Catch ex As Exception
+            Status.Text = "Keine Verbindung zum Update-Server: " & ex.Message
         End Try
     End Sub
 
@@ -102,7 +103,6 @@ Public Class Updater
             Dim cverion As String = My.Application.Info.Version.ToString()
             Dim updateFile As String = "https://github.com/meltavio-studio/Webx---Browser/blob/master/XBrowser.exe?raw=true"
             Dim client As New WebClient()
-            Server_Update_Start.Start()
 
             client.DownloadFile(updateFile, "Update.exe")
             Dim sVersion As FileVersionInfo = FileVersionInfo.GetVersionInfo("Update.exe")
@@ -141,7 +141,7 @@ Public Class Updater
 
             End If
         Catch ex As Exception
-            Status.Text = "Sie verwenden bereits die neuste Version."
+            Status.Text = "Fehler bei der Update-Suche: " & ex.Message
         End Try
     End Sub
 
@@ -162,7 +162,7 @@ Public Class Updater
     Private Sub Update_Reboot_Tick(sender As Object, e As EventArgs) Handles Update_Reboot.Tick
         Try
             Update_Reboot.Stop()
-            Process.Start("Update.exe")
+            ' The installer is already running (started when the new version was found).
             My.Settings.Save()
             Application.Exit()
         Catch ex As Exception

@@ -36,7 +36,7 @@ Public Class Webseite
         'Instantiate an SHA1 object to perform the operation.
         Dim sha1Obj As New SHA1CryptoServiceProvider
         'Convert the string passed into an array of bytes.
-        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        Dim bytesToHash() As Byte = System.Text.Encoding.UTF8.GetBytes(strToHash)
         'Call the ComputeHash method to get the hash back as an array of bytes
         bytesToHash = sha1Obj.ComputeHash(bytesToHash)
         'Declare a local variable to hold the hash as a string

@@ -56,7 +56,7 @@ Public Class Win32Updater
     Private Sub Win32Updater_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
 
-            MkDir("Update")
+            MkDir(Application.StartupPath & "/Update")
         Catch ex As Exception
         End Try
 
@@ -107,16 +107,18 @@ Public Class Win32Updater
                 }
                 DownloadFiles(downloadList)
 
-                Dim versionClient As New WebClient()
                 Dim url As String = "https://raw.githubusercontent.com/meltavio-studio/dl.apps/main/xbrowser.sug"
-                Dim tmpServerversion As String = versionClient.DownloadString(url)
+                Dim tmpServerversion As String
+                Using versionClient As New WebClient()
+                    tmpServerversion = versionClient.DownloadString(url)
+                End Using
 
                 Dim newVersion As Version
 
                 If Version.TryParse(tmpServerversion.Trim(), newVersion) Then
                     Dim currentVersion As Version = My.Application.Info.Version
 
-                    If newVersion = currentVersion Then
+                    If newVersion <= currentVersion Then
                         INIDatei.WritePrivateProfileString(My.Computer.Clock.LocalTime, "INFO", $"Process. [Update-Current]", ".\config\ErrorLogs.log")
                         Label_Status.Text = $"xBrowser ist bereits Aktuell. v{currentVersion}"
                         Button_Update.Text = "Beenden"
@@ -142,7 +144,7 @@ Public Class Win32Updater
 
                         ' Überprüfen, ob das Verzeichnis bereits existiert
                         Try
-                            Dim updateDirectory As String = "Update/" & newVersion.ToString()
+                            Dim updateDirectory As String = Application.StartupPath & "/Update/" & newVersion.ToString()
                             If Not Directory.Exists(updateDirectory) Then
                                 ' Verzeichnis erstellen
                                 MkDir(updateDirectory)
@@ -192,6 +194,10 @@ Public Class Win32Updater
                 Try
                     WebClient.DownloadFile(fileUrl, destinationPath)
                 Catch ex As Exception
+                    Label_Status.Text = $"Fehler beim Herunterladen der Datei update.exe: {ex.Message}"
+                    Button_Update.Text = "Beenden"
+                    Button_Update.Enabled = True
+                    Preloader.Visible = False
                     Exit Sub
                 End Try
             End Using
@@ -265,8 +271,9 @@ exit"
             Dim fileUrl As String = info(0)
             Dim destinationPath As String = info(1)
 
-            Dim WebClient As New WebClient()
-            Await WebClient.DownloadFileTaskAsync(fileUrl, destinationPath)
+            Using WebClient As New WebClient()
+                Await WebClient.DownloadFileTaskAsync(fileUrl, destinationPath)
+            End Using
         Next
     End Function
 

@@ -8,6 +8,8 @@ Namespace Microsoft.Web.WebView2.Core
 
     Public Class CoreWebView2
         Friend ReadOnly Owner As WinForms.WebView2
+        Private ReadOnly receivers As New List(Of CoreWebView2DevToolsProtocolEventReceiver)
+        Private securityEnabled As Boolean
 
         Public Event ServerCertificateErrorDetected As EventHandler(Of CoreWebView2ServerCertificateErrorDetectedEventArgs)
 
@@ -20,41 +22,40 @@ Namespace Microsoft.Web.WebView2.Core
         End Sub
 
         Public Function GetDevToolsProtocolEventReceiver(eventName As String) As CoreWebView2DevToolsProtocolEventReceiver
-            Return New CoreWebView2DevToolsProtocolEventReceiver(Me, eventName)
+            Dim receiver As New CoreWebView2DevToolsProtocolEventReceiver(eventName)
+            receivers.Add(receiver)
+            Return receiver
         End Function
-    End Class
 
-    ''' <summary>
-    ''' For "SecurityStateChanged", each handler added gets one event soon after, on the window's
-    ''' thread, describing the page shown then. Other event names are never raised.
-    ''' </summary>
-    Public Class CoreWebView2DevToolsProtocolEventReceiver
-        Private ReadOnly core As CoreWebView2
-        Private ReadOnly eventName As String
-        Private ReadOnly handlers As New List(Of EventHandler(Of CoreWebView2DevToolsProtocolEventReceivedEventArgs))
+        ''' <summary>
+        ''' Knows "Security.enable" alone: the first call starts the "Security.securityStateChanged"
+        ''' events and reports the state of the page shown then; later calls change nothing.
+        ''' </summary>
+        Public Function CallDevToolsProtocolMethodAsync(methodName As String, parametersAsJson As String) As Task(Of String)
+            If methodName <> "Security.enable" Then Return Task.FromException(Of String)(New ArgumentException("Unknown DevTools method: " & methodName))
+            If Not securityEnabled Then
+                securityEnabled = True
+                OnSecurityStateChanged()
+            End If
+            Return Task.FromResult("{}")
+        End Function
 
-        Friend Sub New(core As CoreWebView2, eventName As String)
-            Me.core = core
-            Me.eventName = eventName
+        ''' <summary>
+        ''' While the Security domain is enabled, posts the shown page's state to the receivers of
+        ''' "Security.securityStateChanged", on the window's thread.
+        ''' </summary>
+        Friend Sub OnSecurityStateChanged()
+            If Not securityEnabled Then Return
+            Dim e As New CoreWebView2DevToolsProtocolEventReceivedEventArgs(SecurityState(Owner))
+            Dim ui As SynchronizationContext = If(SynchronizationContext.Current, New SynchronizationContext())
+            ui.Post(Sub()
+                        For Each receiver In receivers.ToArray()
+                            If receiver.EventName = "Security.securityStateChanged" Then receiver.OnEventReceived(Me, e)
+                        Next
+                    End Sub, Nothing)
         End Sub
 
-        Public Custom Event DevToolsProtocolEventReceived As EventHandler(Of CoreWebView2DevToolsProtocolEventReceivedEventArgs)
-            AddHandler(value As EventHandler(Of CoreWebView2DevToolsProtocolEventReceivedEventArgs))
-                handlers.Add(value)
-                If eventName <> "SecurityStateChanged" Then Return
-                Dim ui As SynchronizationContext = If(SynchronizationContext.Current, New SynchronizationContext())
-                ui.Post(Sub() value(core, New CoreWebView2DevToolsProtocolEventReceivedEventArgs(SecurityState(core.Owner))), Nothing)
-            End AddHandler
-            RemoveHandler(value As EventHandler(Of CoreWebView2DevToolsProtocolEventReceivedEventArgs))
-                handlers.Remove(value)
-            End RemoveHandler
-            RaiseEvent(sender As Object, e As CoreWebView2DevToolsProtocolEventReceivedEventArgs)
-                For Each handler In handlers.ToArray()
-                    handler(sender, e)
-                Next
-            End RaiseEvent
-        End Event
-
+        ''' <summary>The event's parameter object: the state, the scheme and, for https, the certificate.</summary>
         Private Shared Function SecurityState(view As WinForms.WebView2) As String
             Dim page = view.Page
             Dim scheme As String = If(view.Source?.Scheme, "")
@@ -71,10 +72,23 @@ Namespace Microsoft.Web.WebView2.Core
                     details = $"protocol: {page.Protocol}, issuer: {page.Certificate.Issuer}"
                 End If
             End If
-            Return New JObject(New JProperty("params", New JObject(
-                New JProperty("securityState", state), New JProperty("scheme", scheme),
-                New JProperty("certificate", certificate), New JProperty("securityDetails", details)))).ToString()
+            Return New JObject(New JProperty("securityState", state), New JProperty("scheme", scheme),
+                New JProperty("certificate", certificate), New JProperty("securityDetails", details)).ToString()
         End Function
+    End Class
+
+    Public Class CoreWebView2DevToolsProtocolEventReceiver
+        Friend ReadOnly EventName As String
+
+        Public Event DevToolsProtocolEventReceived As EventHandler(Of CoreWebView2DevToolsProtocolEventReceivedEventArgs)
+
+        Friend Sub New(eventName As String)
+            Me.EventName = eventName
+        End Sub
+
+        Friend Sub OnEventReceived(sender As Object, e As CoreWebView2DevToolsProtocolEventReceivedEventArgs)
+            RaiseEvent DevToolsProtocolEventReceived(sender, e)
+        End Sub
     End Class
 
     Public Class CoreWebView2DevToolsProtocolEventReceivedEventArgs

@@ -126,6 +126,7 @@ Namespace Microsoft.Web.WebView2.WinForms
             If id <> navigation Then Return
             Page = loaded
             Invalidate()
+            CoreWebView2?.OnSecurityStateChanged()
             RaiseEvent NavigationCompleted(Me, New CoreWebView2NavigationCompletedEventArgs(loaded.Success))
         End Sub
 

@@ -52,11 +52,19 @@ Public Class BrowsingTests
     End Sub
 
     <Fact>
-    Public Sub Page_ShowsItsSecurityInformation()
+    Public Sub Page_ShowsItsSecurityInformation_OnceANavigation()
         Ui.RunOnPage(Sub(form, server)
                          Ui.WaitFor(Function() Ui.Messages.Any(Function(m) m.StartsWith("Security State: insecure, Scheme: http, Certificate: , Security Details: ")), "the security information")
+                         Dim shown As Integer = SecurityMessages()
+                         Ui.Navigate(Sub() Ui.Type(form, server.Address & "b"))
+                         Ui.Pump(500)
+                         Assert.Equal(shown + 1, SecurityMessages())
                      End Sub)
     End Sub
+
+    Private Shared Function SecurityMessages() As Integer
+        Return Ui.Messages.Where(Function(m) m.StartsWith("Security State: ")).Count()
+    End Function
 
     <Fact>
     Public Sub CertificateError_CancelsTheNavigation()
@@ -111,7 +119,7 @@ Public Class BrowsingTests
     Public Sub Quellcode_ShowsThePagesHtml()
         Ui.RunOnPage(Sub(form, server)
                          form.Webview_Sitecode.PerformClick()
-                         Ui.WaitFor(Function() Ui.Messages.Any(Function(m) m.Contains("<html><body><p>Seite /a</p></body></html>")), "the page source")
+                         Ui.WaitFor(Function() Ui.Messages.Any(Function(m) m.Contains("<html><body><p lang=""de"">Seite /a</p></body></html>")), "the page source")
                      End Sub)
     End Sub
 
@@ -119,17 +127,28 @@ Public Class BrowsingTests
     Public Sub Seiteninformationen_ShowsSchemeHostPortAndSsl()
         Ui.RunOnPage(Sub(form, server)
                          Dim labels As String() = Nothing
-                         Dim seen As Integer = Ui.Messages.Count
+                         Dim reloaded As Date = Nothing
                          Ui.Answers.Add(Function(f)
                                             Dim info = TryCast(f, XBrowser.Siteinfo)
-                                            If info Is Nothing OrElse Ui.Messages.Count = seen Then Return False
-                                            labels = {info.Label_Scheme.Text, info.Label_Domain.Text, info.Label_Port.Text, info.Label_UNC.Text, info.Label_SSL.Text}
-                                            info.Button_OK.PerformClick()
+                                            If info Is Nothing OrElse labels IsNot Nothing Then Return False
+                                            If reloaded = Nothing Then
+                                                ' The page navigates while the dialog is open: its new security state reaches the SSL line.
+                                                reloaded = Date.Now
+                                                info.Label_SSL.Text = "//"
+                                                form.WebView2.Reload()
+                                            ElseIf info.Label_SSL.Text <> "//" OrElse Date.Now > reloaded.AddSeconds(10) Then
+                                                labels = {info.Label_Scheme.Text, info.Label_Domain.Text, info.Label_Port.Text, info.Label_UNC.Text, info.Label_SSL.Text}
+                                                info.Button_OK.PerformClick()
+                                            End If
                                             Return True
                                         End Function)
                          form.Webview_Siteinfo.PerformClick()
                          Assert.Equal({"http", "127.0.0.1", New Uri(server.Address).Port.ToString(), "False", ""}, labels)
-                         Assert.Contains("Security State: insecure", Ui.Messages.Last())
+                         ' Once closed, the dialog shows no more security messages: one a navigation is left.
+                         Dim shown As Integer = SecurityMessages()
+                         Ui.Navigate(Sub() form.Webview_Reload.PerformClick())
+                         Ui.Pump(500)
+                         Assert.Equal(shown + 1, SecurityMessages())
                      End Sub)
     End Sub
 

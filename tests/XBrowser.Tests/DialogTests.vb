@@ -92,4 +92,40 @@ Public Class DialogTests
                    Assert.True(form.Visible)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Herunterladen_WithoutServer_ReportsAndOffersBeenden()
+        Ui.Run(Sub()
+                   Dim form = Ui.Browser()
+                   Dim offered As String = Nothing
+                   Dim deadline As Date = Date.Now.AddSeconds(20)
+                   Ui.Answers.Add(Function(f)
+                                      Dim updater = TryCast(f, XBrowser.Win32Updater)
+                                      If updater IsNot Nothing AndAlso Date.Now > deadline Then updater.Close()
+                                      If updater Is Nothing OrElse Not updater.Button_Update.Enabled Then Return False
+                                      If updater.Button_Update.Text = "Beenden" Then offered = updater.Label_Status.Text
+                                      ' As after a check that found a new version.
+                                      If updater.Button_Update.Text = "Update Suchen" Then updater.Button_Update.Text = "Herunterladen"
+                                      updater.Button_Update.PerformClick()
+                                      Return True
+                                  End Function)
+                   form.Webview_Updater.PerformClick()
+                   Assert.StartsWith("Fehler beim Herunterladen der Datei update.exe", offered)
+                   Assert.True(form.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Updater_FailedCheck_SaysSoAndInstallsNothing()
+        Ui.Run(Sub()
+                   Using updater As New XBrowser.Updater()
+                       updater.Show()
+                       updater.Server_Update_Check.Start()
+                       Ui.WaitFor(Function() updater.Status.Text.StartsWith("Fehler"), "the failed check")
+                       Ui.Pump(1000)
+                       Assert.StartsWith("Fehler bei der Update-Suche", updater.Status.Text)
+                       Assert.False(updater.Update_Reboot.Enabled)
+                   End Using
+               End Sub)
+    End Sub
 End Class

@@ -162,7 +162,7 @@ Friend Class PageServer
                              Return
                          End Try
                          Interlocked.Increment(Requests)
-                         Dim page = Text.Encoding.UTF8.GetBytes($"<html><body><p>Seite {context.Request.Url.AbsolutePath}</p></body></html>")
+                         Dim page = Text.Encoding.UTF8.GetBytes($"<html><body><p lang=""de"">Seite {context.Request.Url.AbsolutePath}</p></body></html>")
                          context.Response.ContentType = "text/html"
                          context.Response.OutputStream.Write(page, 0, page.Length)
                          context.Response.Close()

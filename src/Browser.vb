@@ -241,7 +241,7 @@ Public Class Browser
             My.Settings.Save()
             Application.Exit()
         Catch ex As Exception
-
+            MsgBox("Fehler beim Speichern der Einstellungen: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 

@@ -65,7 +65,7 @@ Public Class Downloads
             My.Settings.Save()
             Me.Close()
         Catch ex As Exception
-
+            MsgBox("Fehler beim Speichern der Einstellungen: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub

@@ -82,7 +82,7 @@ Public Class NoSSL
             My.Settings.Save()
             Me.Close()
         Catch ex As Exception
-
+            MsgBox("Fehler beim Speichern der Einstellungen: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 

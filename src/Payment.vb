@@ -62,6 +62,7 @@ Public Class Payment
             T2.Stop()
             Me.Close()
         Catch ex As Exception
+            MsgBox("Fehler beim Speichern der Einstellungen: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 End Class

@@ -60,6 +60,7 @@ Public Class Siteinfo
             My.Settings.Save()
             Me.Close()
         Catch ex As Exception
+            MsgBox("Fehler beim Speichern der Einstellungen: " & ex.Message, MsgBoxStyle.Critical, "Error")
             Exit Try
         End Try
     End Sub

@@ -30,7 +30,7 @@ Partial Class Browser
         Me.Webview_Config = New System.Windows.Forms.ToolStripMenuItem()
         Me.Webview_Downloads = New System.Windows.Forms.ToolStripMenuItem()
         Me.DevToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WebView2BoundsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WebView2DeviceDpiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WebView2GetHashCodeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SeiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -118,21 +118,21 @@ Partial Class Browser
         'DevToolStripMenuItem
         '
         Me.DevToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer))
-        Me.DevToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.WebView2DeviceDpiToolStripMenuItem, Me.WebView2GetHashCodeToolStripMenuItem})
+        Me.DevToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WebView2BoundsToolStripMenuItem, Me.WebView2DeviceDpiToolStripMenuItem, Me.WebView2GetHashCodeToolStripMenuItem})
         Me.DevToolStripMenuItem.ForeColor = System.Drawing.Color.Silver
         Me.DevToolStripMenuItem.Image = My.Resources.Resources.Google_Chromium
         Me.DevToolStripMenuItem.Name = "DevToolStripMenuItem"
         Me.DevToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
         Me.DevToolStripMenuItem.Text = "[&Dev]"
         '
-        'ToolStripMenuItem2
+        'WebView2BoundsToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.BackColor = System.Drawing.Color.FromArgb(CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer))
-        Me.ToolStripMenuItem2.ForeColor = System.Drawing.Color.DarkGray
-        Me.ToolStripMenuItem2.Image = My.Resources.Resources.Google_Chromium
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(205, 22)
-        Me.ToolStripMenuItem2.Text = "WebView2.Bounds"
+        Me.WebView2BoundsToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer))
+        Me.WebView2BoundsToolStripMenuItem.ForeColor = System.Drawing.Color.DarkGray
+        Me.WebView2BoundsToolStripMenuItem.Image = My.Resources.Resources.Google_Chromium
+        Me.WebView2BoundsToolStripMenuItem.Name = "WebView2BoundsToolStripMenuItem"
+        Me.WebView2BoundsToolStripMenuItem.Size = New System.Drawing.Size(205, 22)
+        Me.WebView2BoundsToolStripMenuItem.Text = "WebView2.Bounds"
         '
         'WebView2DeviceDpiToolStripMenuItem
         '
@@ -494,7 +494,7 @@ Partial Class Browser
     Friend WithEvents URL2 As MetroSuite.MetroTextbox
     Friend WithEvents MB1 As MetroSuite.MetroButton
     Friend WithEvents DevToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents WebView2BoundsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AktualisierenToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents WebView2DeviceDpiToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents WebView2GetHashCodeToolStripMenuItem As ToolStripMenuItem

@@ -248,7 +248,7 @@ Public Class Browser
     ''' <summary>
     ''' Handles both About menu items.
     ''' </summary>
-    Private Sub Webview_Abourt_Click(sender As Object, e As EventArgs) Handles Webview_Abourt.Click, Webview_About.Click
+    Private Sub Webview_About_Click(sender As Object, e As EventArgs) Handles Webview_Abourt.Click, Webview_About.Click
         Try
             About.ShowDialog()
         Catch ex As Exception
@@ -432,7 +432,7 @@ exit"
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub WebView2BoundsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WebView2BoundsToolStripMenuItem.Click
         Try
             MsgBox("DEV-String: " & vbNewLine & vbNewLine & Me.WebView2.Bounds.ToString, vbInformation, "Developer")
         Catch ex As Exception

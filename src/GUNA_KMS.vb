@@ -11,7 +11,7 @@ Public Class GUNA_KMS
         End Try
     End Sub
 
-    Private Sub GunaAdvenceButton1_Click(sender As Object, e As EventArgs) Handles Guna2Button1.Click
+    Private Sub Guna2Button1_Click(sender As Object, e As EventArgs) Handles Guna2Button1.Click
         Try
             ' Guna2Button1, the OK button, only closes this dialog; no DialogResult is set.
             Me.Close()

@@ -70,7 +70,7 @@ Public Class Siteinfo
         If receiver IsNot Nothing Then RemoveHandler receiver.DevToolsProtocolEventReceived, AddressOf SSLInfo_EventReceived
     End Sub
 
-    Private Sub Guna2HtmlLabel1_Click(sender As Object, e As EventArgs) Handles Label_Domain.Click
+    Private Sub Label_Domain_Click(sender As Object, e As EventArgs) Handles Label_Domain.Click
 
     End Sub
 End Class

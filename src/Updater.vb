@@ -100,13 +100,13 @@ Public Class Updater
 
             Dim OutputFolder As String = Path.Combine(folderPath, ".\app.cache\Update\")
 
-            Dim cverion As String = My.Application.Info.Version.ToString()
+            Dim cVersion As String = My.Application.Info.Version.ToString()
             Dim updateFile As String = "https://github.com/meltavio-studio/Webx---Browser/blob/master/XBrowser.exe?raw=true"
             Dim client As New WebClient()
 
             client.DownloadFile(updateFile, "Update.exe")
             Dim sVersion As FileVersionInfo = FileVersionInfo.GetVersionInfo("Update.exe")
-            Dim sPorductVersion As String = sVersion.ProductVersion
+            Dim sProductVersion As String = sVersion.ProductVersion
 
             If Not Directory.Exists(OutputFolder) Then
                 Directory.CreateDirectory(OutputFolder)
@@ -129,7 +129,7 @@ Public Class Updater
                 Console.WriteLine("{0} wurde heruntergeladen und gespeichert unter {1}.", entry.Value, outputFileQueue)
             Next
 
-            If Version.Parse(sPorductVersion) > Version.Parse(cverion) Then
+            If Version.Parse(sProductVersion) > Version.Parse(cVersion) Then
                 Dim Inst_Update As DialogResult = CInt(Status.Text = "Eine neue Version ist verfügbar, Das Update wird heruntergeladen und installiert ...")
                 Server_Update_Start.Start()
                 Inst_Update = DialogResult.Yes

@@ -70,7 +70,7 @@ Public Class Win32Updater
         End Try
     End Sub
 
-    Private Sub Button_OK_Click(sender As Object, e As EventArgs) Handles Button_Update.Click
+    Private Sub Button_Update_Click(sender As Object, e As EventArgs) Handles Button_Update.Click
         Try
             If (Button_Update.Text = "Update Suchen") Then
                 Label_Status.Text = "Update wird gesucht ..."

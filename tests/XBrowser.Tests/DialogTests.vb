@@ -35,7 +35,7 @@ Public Class DialogTests
     Public Sub DevMenu_ShowsBoundsDpiAndHashCode()
         Ui.Run(Sub()
                    Dim form = Ui.Browser()
-                   form.ToolStripMenuItem2.PerformClick()
+                   form.WebView2BoundsToolStripMenuItem.PerformClick()
                    form.WebView2DeviceDpiToolStripMenuItem.PerformClick()
                    form.WebView2GetHashCodeToolStripMenuItem.PerformClick()
                    Assert.Equal(3, Ui.Messages.Count)

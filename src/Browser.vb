@@ -276,8 +276,6 @@ Public Class Browser
 
     Private Sub Browser_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim updaterPath As String = "cmd.exe"
-
             ' Überprüfe, ob die update.exe existiert
             Dim updateFilePath As String = IO.Path.Combine(Application.StartupPath & "/Update", "update.exe")
             If IO.File.Exists(updateFilePath) Then
@@ -330,16 +328,6 @@ exit"
         Catch ex As Exception
             ' Logge allgemeine Fehler beim Formularladen
             Console.WriteLine("Error during Form Load: " & ex.Message)
-        End Try
-
-        Try
-            ' Zugriff auf die aktuelle Form des WebView2-Steuerelements
-            Dim currentForm As Form = Me.WebView2.FindForm()
-
-            ' Form als String speichern
-            Dim webView2Source As String = currentForm.ToString()
-        Catch ex As Exception
-
         End Try
 
         Try

@@ -31,9 +31,8 @@ Public Class Downloads
     End Function
 
     Public Function INI_WriteValueToFile(ByVal strSection As String, ByVal strKey As String, ByVal strValue As String, ByVal strFile As String) As Boolean
-        Dim eRet As Integer = INIDatei.WritePrivateProfileString(strSection, strKey, strValue, strFile)
         ' A nonzero result converts to True, and zero to False.
-        Return eRet
+        Return INIDatei.WritePrivateProfileString(strSection, strKey, strValue, strFile)
     End Function
 
     Public Function getSHA1Hash(ByVal strToHash As String) As String

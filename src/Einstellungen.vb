@@ -107,32 +107,13 @@ Public Class Einstellungen
     Private Sub Guna2Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Guna2Button1.Click
 
         Try
-            Dim Java As String = "Config"
-            Dim Javakey As String = "Java"
             ' The Boolean converts to "True" or "False", which are the strings the Load handler
             ' compares against.
-            Dim Javavalue As String = CB1.Checked
-            Dim Javaini As String = ".\app.cache\ConfigData.ini"
-            INIDatei.WritePrivateProfileString(Java, Javakey, Javavalue, Javaini)
-
-            Dim Html5 As String = "Config"
-            Dim Html5key As String = "Html5"
-            Dim Html5value As String = CB2.Checked
-            Dim Html5ini As String = ".\app.cache\ConfigData.ini"
-            INIDatei.WritePrivateProfileString(Html5, Html5key, Html5value, Html5ini)
-
-            Dim WebOpt As String = "Config"
-            Dim WebOptkey As String = "Web-opt"
-            Dim WebOptvalue As String = CB3.Checked
-            Dim WebOptini As String = ".\app.cache\ConfigData.ini"
-            INIDatei.WritePrivateProfileString(WebOpt, WebOptkey, WebOptvalue, WebOptini)
-
-            Dim Agend As String = "Config"
-            Dim Agendkey As String = "Web-agend"
+            INIDatei.WritePrivateProfileString("Config", "Java", CB1.Checked, ".\app.cache\ConfigData.ini")
+            INIDatei.WritePrivateProfileString("Config", "Html5", CB2.Checked, ".\app.cache\ConfigData.ini")
+            INIDatei.WritePrivateProfileString("Config", "Web-opt", CB3.Checked, ".\app.cache\ConfigData.ini")
             ' With DropDownList the text is one of the three items, or empty if none was picked.
-            Dim Agendvalue As String = CB4.Text.ToString
-            Dim Agendini As String = ".\app.cache\ConfigData.ini"
-            INIDatei.WritePrivateProfileString(Agend, Agendkey, Agendvalue, Agendini)
+            INIDatei.WritePrivateProfileString("Config", "Web-agend", CB4.Text, ".\app.cache\ConfigData.ini")
             My.Settings.Save()
             ' The dialog closes only after all four writes. An exception keeps it open with the
             ' reason, and some keys may already be written.

@@ -49,14 +49,10 @@ Public Class Updater
         Catch ex As Exception
         End Try
         Try
-            Dim parentFrom As Form = Me
-            parentFrom.FormBorderStyle = FormBorderStyle.FixedDialog
-            Dim parentTo As Form = Me
-            parentTo.BackColor = Color.White
-            Dim parentTo1 As Form = Me
-            parentTo1.ShowInTaskbar = False
-            Dim parentTo2 As Form = Me
-            parentTo2.MaximizeBox = False
+            Me.FormBorderStyle = FormBorderStyle.FixedDialog
+            Me.BackColor = Color.White
+            Me.ShowInTaskbar = False
+            Me.MaximizeBox = False
         Catch ex As Exception
         End Try
         Try

@@ -221,7 +221,6 @@ Public Class Win32Updater
         Try
             Update_Installer.Stop()
 
-            Dim sourceExecutable As String = "cmd.exe"
             Dim executablePath As String = Path.Combine(Application.StartupPath & "/Update", "update.exe")
 
             If File.Exists(executablePath) Then

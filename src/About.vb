@@ -8,10 +8,10 @@ Public Class About
         ' "v0.00".
         Try
             ' GUI Stuff.
-            Browser_Engine.Text = "Engine: v" & Browser.WebView2.ProductVersion.ToString()
+            Browser_Engine.Text = "Engine: v" & Browser.WebView2.ProductVersion
             Browser_Version.Text = "App: v" & My.Application.Info.Version.ToString()
-            Browser_OEM.Text = My.Application.Info.Copyright.ToString()
-            Browser_Name.Text = My.Application.Info.Title.ToString()
+            Browser_OEM.Text = My.Application.Info.Copyright
+            Browser_Name.Text = My.Application.Info.Title
         Catch ex As Exception : End Try
     End Sub
 

@@ -23,7 +23,7 @@ Public Module AcrylicForm
         ' The color is passed in ABGR byte order rather than the ARGB order of Color.
         policy.GradientColor = ToAbgr(blurColor)
 
-        Dim windowHandle As IntPtr = New HandleRef(window, window.Handle).Handle
+        Dim windowHandle As IntPtr = window.Handle
 
         Dim data As New WindowCompositionAttributeData()
         data.Attribute = WCA.ACCENT_POLICY

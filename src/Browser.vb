@@ -44,7 +44,7 @@ Public Class Browser
                           End Sub)
 
                 ' Check whether the visited page is using SSL / Port: 443 or not ... 
-                If WebView2.Source.Port = "443" Then
+                If WebView2.Source.Port = 443 Then
                     URL.IconLeft = My.Resources.MetroUI_Folder_OS_Security_icon
                 Else
                     ' Call a MessageBox like in an browser ...

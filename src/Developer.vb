@@ -35,7 +35,7 @@ Public Class Developer
         Try
             ' Any failure, such as Source still being Nothing, is swallowed and Output_TXT keeps
             ' its previous text.
-            Output_TXT.Text = Browser.WebView2.Source.Fragment.ToString
+            Output_TXT.Text = Browser.WebView2.Source.Fragment
         Catch ex As Exception
         End Try
     End Sub
@@ -49,7 +49,7 @@ Public Class Developer
     End Sub
     Private Sub EXP_Lab_OPT_04_Click(sender As Object, e As EventArgs) Handles EXP_Lab_OPT_04.Click
         Try
-            Output_TXT.Text = Browser.WebView2.Source.UserInfo.ToString
+            Output_TXT.Text = Browser.WebView2.Source.UserInfo
         Catch ex As Exception
         End Try
     End Sub

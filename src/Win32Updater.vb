@@ -13,7 +13,7 @@ Public Class Win32Updater
     Public Property Updater_Server As String = "https://raw.githubusercontent.com"
     Public Property Updater_Path As String = "/meltavio-studio/dl.apps/refs/heads/main/"
     Public Property Updater_Binär As String = "xbrowser.sug"
-    Public Property Updater_App As String = My.Application.Info.Title.ToString
+    Public Property Updater_App As String = My.Application.Info.Title
 
     Private Declare Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileString" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Boolean
     Private Declare Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileString" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
